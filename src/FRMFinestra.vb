@@ -343,7 +343,7 @@ Public Class FRMFinestra
         ' wraps.
         If COLLISIONE = 0 Or (COLLISIONE = 2 And Not cSenzaMuro) Then
             Tempo.Enabled = False
-            Scelta = MsgBox("Hai fatto " & cNPunti & " punti" & vbCrLf & "Vuoi iniziare un altra partita?", MsgBoxStyle.YesNo, "Game Over")
+            Scelta = MsgBox("Hai fatto " & cNPunti - 1 & " punti" & vbCrLf & "Vuoi iniziare un altra partita?", MsgBoxStyle.YesNo, "Game Over")
 
             If Scelta = vbYes Then
                 PREPARA_PER_NUOVA_PARTITA()
@@ -557,15 +557,15 @@ Public Class FRMFinestra
         Dim Numero As New Random
         Do Until SeAggiungo
             SeAggiungo = True
-            ' Next(130) gives 0 to 129, and keeping nonzero multiples of 10 limits X to 10..120.
-            ' For Y, Next(170) with the test > 30 limits it to 40..160.
-            cXmosca = Numero.Next(cMargineX - 10)
+            ' Next(140) gives 0 to 139, and keeping nonzero multiples of 10 limits X to 10..130.
+            ' For Y, Next(180) with the test > 30 limits it to 40..170.
+            cXmosca = Numero.Next(cMargineX)
 
             If cXmosca Mod 10 = 0 And cXmosca <> 0 And Not COLPITO_COSE_DI_SFONDO(cXmosca, cYmosca, cTipoSfondo) Then
             Else
                 Dim Tentativi As Integer = 0
                 Do Until cXmosca Mod 10 = 0 And cXmosca <> 0 And Not COLPITO_COSE_DI_SFONDO(cXmosca, cYmosca, cTipoSfondo)
-                    cXmosca = Numero.Next(cMargineX - 10)
+                    cXmosca = Numero.Next(cMargineX)
                     Tentativi += 1
                     If Tentativi = 200 Then
                         CREA_PUNTO()
@@ -573,11 +573,11 @@ Public Class FRMFinestra
                 Loop
             End If
             'problema qui in quanto questo puntio c'è quando il corpo del serpente è vicino al punto.
-            cYmosca = Numero.Next(cMargineY - 10)
+            cYmosca = Numero.Next(cMargineY)
             If cYmosca Mod 10 = 0 And cYmosca <> 0 And cYmosca > 30 And Not COLPITO_COSE_DI_SFONDO(cXmosca, cYmosca, cTipoSfondo) Then
             Else
                 Do Until cYmosca Mod 10 = 0 And cYmosca <> 0 And cYmosca > 30 And Not COLPITO_COSE_DI_SFONDO(cXmosca, cYmosca, cTipoSfondo)
-                    cYmosca = Numero.Next(cMargineY - 10)
+                    cYmosca = Numero.Next(cMargineY)
                 Loop
             End If
             cPosizionePunto.X = cXmosca
@@ -745,6 +745,41 @@ Public Class FRMFinestra
         CImmagineSfondoLabirinto = PSFONDOLABIRINTO.Image
     End Sub
     ''' <summary>
+    ''' Fills the obstacle cells that COLPITO_COSE_DI_SFONDO compares against the head: entries 1 to
+    ''' 9 of PuntoLabirintoFiume for Fiume and 1 to 34 of PuntoLabirintoLabirinto for Labirinto.
+    ''' None lies on row y = 70, where the snake starts, and no free cell is closed in.
+    ''' </summary>
+    Private Sub CARICA_PUNTI_SFONDO()
+        Dim Indice As Integer = 0
+        'il fiume scende dritto dal muro in basso fino a y = 90, sulla colonna x = 70
+        For i As Integer = 1 To 9
+            PuntoLabirintoFiume(i) = New Point(70, 80 + i * 10)
+        Next
+
+        'il labirinto: due muri in alto che lasciano un passaggio a x = 70, uno in mezzo,
+        'uno che scende dal mezzo e due che salgono dal muro in basso.
+        For X As Integer = 10 To 130 Step 10
+            If X <> 70 Then
+                Indice += 1
+                PuntoLabirintoLabirinto(Indice) = New Point(X, 50)
+            End If
+        Next
+        For X As Integer = 30 To 110 Step 10
+            Indice += 1
+            PuntoLabirintoLabirinto(Indice) = New Point(X, 100)
+        Next
+        For Y As Integer = 110 To 130 Step 10
+            Indice += 1
+            PuntoLabirintoLabirinto(Indice) = New Point(70, Y)
+        Next
+        For Y As Integer = 130 To 170 Step 10
+            Indice += 1
+            PuntoLabirintoLabirinto(Indice) = New Point(30, Y)
+            Indice += 1
+            PuntoLabirintoLabirinto(Indice) = New Point(110, Y)
+        Next
+    End Sub
+    ''' <summary>
     ''' Creates Casella1 to Casella6 at ring indices 1 to 6, leaving cNCasella at 7.
     ''' </summary>
     Private Sub CREA_LE_TRE_CASELLE_INTERMEDIE()
@@ -785,6 +820,7 @@ Public Class FRMFinestra
 
 
     Private Sub CMDNuovaPartita_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMDNuovaPartita.Click
+        Tempo.Enabled = False
         PREPARA_PER_NUOVA_PARTITA()
     End Sub
 
