@@ -5,9 +5,7 @@ Public Class GiocoTests
     <Fact>
     Public Sub La_finestra_parte_con_il_serpente_al_posto_di_partenza()
         Assert.Same(Forms.FRMFinestra, F)
-        Assert.Equal(New Point(100, 70), F.PICTesta.Location)
-        Assert.Equal(New Point(30, 70), F.PICCoda.Location)
-        Assert.Equal(8, Serpente().Count)
+        ControllaPartenza()
         Assert.False(F.LBLPunteggio.Visible)
     End Sub
 
@@ -81,8 +79,7 @@ Public Class GiocoTests
         Assert.Null(GameOver)
         Tick()
         Assert.StartsWith("Hai fatto 1 punti", GameOver)
-        Assert.Equal(New Point(100, 70), F.PICTesta.Location)
-        Assert.Equal(8, Serpente().Count)
+        ControllaPartenza()
         Assert.False(F.Tempo.Enabled)
     End Sub
 
@@ -115,9 +112,7 @@ Public Class GiocoTests
         Tick()
         F.CMDNuovaPartita.PerformClick()
         Assert.DoesNotContain(F.Controls.Cast(Of Control)(), Function(C) C.Name.StartsWith("Mosca"))
-        Assert.Equal(8, Serpente().Count)
-        Assert.Equal(New Point(100, 70), F.PICTesta.Location)
-        Assert.Equal(New Point(30, 70), F.PICCoda.Location)
+        ControllaPartenza()
         Assert.Same(F.PSFONDOSCRITTA.Image, F.PICOpzioni.Image)
         Dim Fine As Date = Now.AddMilliseconds(500)
         Do While Now < Fine

@@ -84,6 +84,13 @@ Public MustInherit Class Partita
         Imposta("cPosizionePunto", P)
     End Sub
 
+    ''' <summary>The start layout: six boxes, head at (100,70), tail at (30,70).</summary>
+    Protected Sub ControllaPartenza()
+        Assert.Equal(New Point(100, 70), F.PICTesta.Location)
+        Assert.Equal(New Point(30, 70), F.PICCoda.Location)
+        Assert.Equal(6 + 2, Serpente().Count)
+    End Sub
+
     ''' <summary>The cells of the snake: its boxes, then head and tail.</summary>
     Protected Function Serpente() As List(Of Point)
         Dim Celle As New List(Of Point)
