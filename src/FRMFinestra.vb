@@ -750,7 +750,6 @@ Public Class FRMFinestra
     ''' None lies on row y = 70, where the snake starts, and no free cell is closed in.
     ''' </summary>
     Private Sub CARICA_PUNTI_SFONDO()
-        Dim Indice As Integer = 0
         'il fiume scende dritto dal muro in basso fino a y = 90, sulla colonna x = 70
         For i As Integer = 1 To 9
             PuntoLabirintoFiume(i) = New Point(70, 80 + i * 10)
@@ -758,6 +757,7 @@ Public Class FRMFinestra
 
         'il labirinto: due muri in alto che lasciano un passaggio a x = 70, uno in mezzo,
         'uno che scende dal mezzo e due che salgono dal muro in basso.
+        Dim Indice As Integer = 0
         For X As Integer = 10 To 130 Step 10
             If X <> 70 Then
                 Indice += 1
