@@ -499,7 +499,7 @@ Partial Class FRMFinestra
         'FRMFinestra
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.SystemColors.Control
         Me.ClientSize = New System.Drawing.Size(322, 190)
         Me.Controls.Add(Me.PSFONDOLABIRINTO)

@@ -10,6 +10,12 @@ Public Class GiocoTests
     End Sub
 
     <Fact>
+    Public Sub I_muri_stanno_dove_la_testa_muore()
+        Assert.Equal(CInt(Campo("cMargineX")), F.PICMuroDestra.Left)
+        Assert.Equal(CInt(Campo("cMargineY")), F.PICMuroBasso.Top)
+    End Sub
+
+    <Fact>
     Public Sub La_prima_freccia_avvia_il_gioco()
         Assert.False(F.Tempo.Enabled)
         Tasto(Keys.Down)
