@@ -93,13 +93,16 @@ Public Class FRMFinestra
         For i As Integer = 1 To cNCasella
             Casella = CType(Controls("Casella" & i), PictureBox)
             Controls.Remove(Casella)
+            If Casella IsNot Nothing Then Casella.Dispose()
         Next
         Dim Mosca As PictureBox
         ' & binds looser than -, so this is "Mosca" & (cNPunti - 1). That is the fly now on the
         ' board, because CREA_PUNTO names it before raising cNPunti.
         Mosca = CType(Controls("Mosca" & cNPunti - 1), PictureBox)
         Controls.Remove(Mosca)
+        If Mosca IsNot Nothing Then Mosca.Dispose()
         LBLPunteggio.Visible = False
+        LBLPausa.Visible = False
     End Sub
 
     Private Sub RESETTA_VARIABILI()
@@ -122,6 +125,9 @@ Public Class FRMFinestra
         cNPunti = 0
         Inizio = True
         cDirezionePrecedente = 39
+        Pausa = False
+        cMangiato = False
+        cPosizionePunto = Point.Empty 'the removed fly can't be eaten by the new head
     End Sub
 
     ''' <summary>
@@ -199,7 +205,7 @@ Public Class FRMFinestra
                 Tempo.Enabled = True
                 LBLPausa.Visible = False
 
-            Else
+            ElseIf Tempo.Enabled Or Inizio Then 'an ended game is not paused, so Enter can't restart it
                 Pausa = True
                 Tempo.Enabled = False
                 LBLPausa.Visible = True
@@ -301,6 +307,9 @@ Public Class FRMFinestra
 
 
         SPOSTA_IMMAGINE(PICTesta, DIREZIONE)
+        ' Senza muri the head wraps before the fly and collision checks, so these see the cell on
+        ' the far side.
+        If cSenzaMuro AndAlso CONTROLLA_COLLISIONE_AVVENUTA() = 2 Then SPOSTA_TESTA_SENZA_MURO(PICTesta, DIREZIONE)
         CAMBIA_BITMAP_TESTA(DIREZIONE)
         'è stata mangiata la mosca?
         If Not cMangiato Then
@@ -331,6 +340,7 @@ Public Class FRMFinestra
             Dim Mosca As PictureBox
             Mosca = CType(Controls("Mosca" & cNPunti - 1), PictureBox)
             Controls.Remove(Mosca)
+            Mosca.Dispose()
             CREA_PUNTO()
             cMangiato = True
         Else
@@ -340,7 +350,7 @@ Public Class FRMFinestra
         COLLISIONE = CONTROLLA_COLLISIONE_AVVENUTA()
 
         ' 0 always ends the game. A wall ends it only when cSenzaMuro is False; otherwise the head
-        ' wraps.
+        ' has wrapped already, just after its move.
         If COLLISIONE = 0 Or (COLLISIONE = 2 And Not cSenzaMuro) Then
             Tempo.Enabled = False
             Scelta = MsgBox("Hai fatto " & cNPunti - 1 & " punti" & vbCrLf & "Vuoi iniziare un altra partita?", MsgBoxStyle.YesNo, "Game Over")

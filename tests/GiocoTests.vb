@@ -106,19 +106,36 @@ Public Class GiocoTests
     Public Sub Senza_muri_la_testa_rientra_dal_lato_opposto()
         F.cSenzaMuro = True
         Tasto(Keys.Right)
+        MettiMosca(New Point(10, 70))
         Tick(4)
         Assert.Equal(New Point(10, 70), F.PICTesta.Location)
+        Assert.Equal("1", F.LBLPunteggio.Text)
         Assert.Null(GameOver)
         Assert.True(F.Tempo.Enabled)
+        'oltre l'angolo in alto a sinistra e quello opposto, fino al corpo
+        Tasto(Keys.Up)
+        Tick(4)
+        Assert.Equal(New Point(10, 170), F.PICTesta.Location)
+        Tasto(Keys.Left)
+        Tick()
+        Tasto(Keys.Down)
+        Tick()
+        Tasto(Keys.Right)
+        Assert.Null(GameOver)
+        Tick()
+        Assert.NotNull(GameOver)
     End Sub
 
     <Fact>
     Public Sub Nuova_partita_rimette_il_serpente_e_aspetta_un_tasto()
         Tasto(Keys.Right)
         Tick()
+        MettiMosca(New Point(100, 70)) 'dove arriva la testa nuova
+        Tasto(Keys.Enter)
         F.CMDNuovaPartita.PerformClick()
         Assert.DoesNotContain(F.Controls.Cast(Of Control)(), Function(C) C.Name.StartsWith("Mosca"))
         ControllaPartenza()
+        Assert.False(F.LBLPausa.Visible)
         Assert.Same(F.PSFONDOSCRITTA.Image, F.PICOpzioni.Image)
         Dim Fine As Date = Now.AddMilliseconds(500)
         Do While Now < Fine
