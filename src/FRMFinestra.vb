@@ -358,8 +358,6 @@ Public Class FRMFinestra
             If Scelta = vbYes Then
                 PREPARA_PER_NUOVA_PARTITA()
             End If
-        ElseIf COLLISIONE = 2 And cSenzaMuro Then
-            SPOSTA_TESTA_SENZA_MURO(PICTesta, DIREZIONE)
         End If
 
         ' After a restart, INIZIA_PARTITA has already rebuilt and moved the snake, so rotating
