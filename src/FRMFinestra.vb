@@ -74,7 +74,7 @@ Public Class FRMFinestra
     ''' <summary>
     ''' Images load first because INIZIA_PARTITA assigns head and tail images from them.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub FRMFinestra_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         'devo caricare le bitmap
         CARICA_IMMAGINI()
 
@@ -139,7 +139,7 @@ Public Class FRMFinestra
         'qui creo un primo serpente e lo metto nello schermo.
         Dim Posizione As Point
 
-        CREA_LE_TRE_CASELLE_INTERMEDIE()
+        CREA_LE_CASELLE_INTERMEDIE()
         'la prima casella deve essere la testa.
 
 
@@ -684,7 +684,7 @@ Public Class FRMFinestra
     End Sub
     ''' <summary>
     ''' Besides arrow keys, codes 1 right, 2 left, 3 up and 4 down are accepted;
-    ''' CREA_LE_TRE_CASELLE_INTERMEDIE stores 1 for the starting boxes.
+    ''' CREA_LE_CASELLE_INTERMEDIE stores 1 for the starting boxes.
     ''' </summary>
     Private Sub CAMBIA_BITMAP_CODA(ByVal Direzione As Integer)
         Select Case Direzione
@@ -790,7 +790,7 @@ Public Class FRMFinestra
     ''' <summary>
     ''' Creates Casella1 to Casella6 at ring indices 1 to 6, leaving cNCasella at 7.
     ''' </summary>
-    Private Sub CREA_LE_TRE_CASELLE_INTERMEDIE()
+    Private Sub CREA_LE_CASELLE_INTERMEDIE()
         CREA_CASELLA(30, 70, 1)
         cArrey(1, 1) = 30
         cArrey(1, 2) = 70

@@ -3,7 +3,7 @@ Imports WindowsApplication1
 
 ''' <summary>
 ''' Starts the game window as the program does: My.Application's OnCreateMainForm picks the
-''' default instance of FRMFinestra, which is shown so that Form1_Load runs. Keys, ticks and
+''' default instance of FRMFinestra, which is shown so that FRMFinestra_Load runs. Keys, ticks and
 ''' Private members are reached through reflection.
 ''' </summary>
 Public MustInherit Class Partita
