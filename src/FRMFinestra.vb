@@ -19,7 +19,7 @@ Public Class FRMFinestra
     Private cNumeroTotaleUnita As Integer = 0 'corrisponde alla grandezza del arrey, poichè a 200 non mi da errore, significa che il numero massimo è 200
     Private cNPunti As Integer = 0 'ogni punto che si crea è differenziato con un numero diverso. 
     Private Inizio As Boolean = True 'è una variabile bool, permette di sapere quando è il momento di riproporre lo Sfondo. Mi spiego, quando una nuova partita inizia, cancella, resetta e re-inizia devo far scomparire il serpente e riproporre lo sfondo, quindi devono avvenire degli eventi esecuzionali:
-    Private cDirezionePrecedente As Integer = 39 '39 è la codifica per il tasto destro, la direzione iniziale è quella verso destra, anche perchè c'è la testa guarda a destra e serve a non fare mettere la freccia opposta al serpente.
+    Private cDirezionePrecedente As Integer = Keys.Right '39 è la codifica per il tasto destro, la direzione iniziale è quella verso destra, anche perchè c'è la testa guarda a destra e serve a non fare mettere la freccia opposta al serpente.
 
     Private cDirezione As Integer  'direzione verso cui il serpente è dirottato
     Private cCambioDirezione As Boolean 'è un valore bool che pemette di sapere se bisogna o meno creare una curva.
@@ -124,7 +124,7 @@ Public Class FRMFinestra
         cNumeroTotaleUnita = 0
         cNPunti = 0
         Inizio = True
-        cDirezionePrecedente = 39
+        cDirezionePrecedente = Keys.Right
         Pausa = False
         cMangiato = False
         cPosizionePunto = Point.Empty 'the removed fly can't be eaten by the new head
@@ -154,7 +154,7 @@ Public Class FRMFinestra
         CType(Controls("Casella" & cArreyNomeCasella(1)), PictureBox).Location = Posizione
 
         'qui aggiungo il pezzo al serpentone.
-        CDirezionePresa(0) = 39 'messo su destre
+        CDirezionePresa(0) = Keys.Right 'messo su destre
 
         'qui devo creare la coda
         PICCoda.Location = Posizione
@@ -164,7 +164,7 @@ Public Class FRMFinestra
         cDirezioneSecondaCasella(0) = 2
         cDirezioneSecondaCasella(1) = 2
 
-        cDirezione = 39
+        cDirezione = Keys.Right
         cCambioDirezione = False
 
         MUOVI_SERPENTE(cDirezione, cCambioDirezione)
