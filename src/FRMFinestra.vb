@@ -151,7 +151,7 @@ Public Class FRMFinestra
         Posizione = New Point(30, 70)
         'il secondo punto (le altre le sposta il timer chiamato tempo funzionante
         'durante il ciclo "CORPO SERPENTE MUOVI" con il nome "Casella" & 1, andando a prendere il nome della casella attraverso la relazione dell'Arrey 1 
-        CType(Controls("Casella" & cArreyNomeCasella(1)), PictureBox).Location = Posizione
+        Controls("Casella" & cArreyNomeCasella(1)).Location = Posizione
 
         'qui aggiungo il pezzo al serpentone.
         CDirezionePresa(0) = Keys.Right 'messo su destre
@@ -294,7 +294,7 @@ Public Class FRMFinestra
         PosizioneTesta = PICTesta.Location
         ' Read before anything moves: this becomes the tail's new place, or the new box's place
         ' when growing.
-        PosizionePrimaCasella = CType(Controls("Casella" & cArreyNomeCasella(1)), PictureBox).Location
+        PosizionePrimaCasella = Controls("Casella" & cArreyNomeCasella(1)).Location
         DirezionePrimaCasella = CDirezionePresa(0)
         CDirezionePresa(cNCasella - 1) = DIREZIONE
 
@@ -392,7 +392,7 @@ Public Class FRMFinestra
         Dim PosizioneCasella As Point
 
         For i As Integer = 1 To cNCasella - 1
-            PosizioneCasella = CType(Controls("Casella" & cArreyNomeCasella(i)), PictureBox).Location
+            PosizioneCasella = Controls("Casella" & cArreyNomeCasella(i)).Location
             If PosizioneCasella = PosizioneTesta Then
                 Return 0
             End If
@@ -424,7 +424,6 @@ Public Class FRMFinestra
     ''' on a change of direction and MOSSA_CONSENTITA rejects reversals.
     ''' </summary>
     Private Sub CREA_BITMAP_CURVA(ByVal Immagine As PictureBox, ByVal DirezioneAdesso As Integer, ByVal DirezionePrecedente As Integer)
-        Dim Casella As String = Immagine.Name
 
         If DirezionePrecedente = Keys.Down Then
             If DirezioneAdesso = Keys.Left Then
@@ -492,13 +491,11 @@ Public Class FRMFinestra
     ''' is always the next free number, and the ring runs from 1 to cNCasella - 1.
     ''' </summary>
     Private Sub CREA_CASELLA(ByVal X As Integer, ByVal Y As Integer, ByVal Direzione As Integer)
-        Dim Casella As String = "Casella" & cNCasella
         Dim PicturaStruttura As New PictureBox
         PicturaStruttura.Height = 10
         PicturaStruttura.Width = 10
-        PicturaStruttura.Name = Casella
-        Dim Positions As New Point(X, Y)
-        PicturaStruttura.Location = Positions
+        PicturaStruttura.Name = "Casella" & cNCasella
+        PicturaStruttura.Location = New Point(X, Y)
         PicturaStruttura.BringToFront()
 
         CDirezionePresa(cNCasella) = Direzione
@@ -595,7 +592,7 @@ Public Class FRMFinestra
                 Dim Posizione As Point
                 Try
 
-                    Posizione = CType(Controls("Casella" & i), PictureBox).Location
+                    Posizione = Controls("Casella" & i).Location
                 Catch ex As Exception
                     SeAggiungo = False
                     Exit For
@@ -614,9 +611,8 @@ Public Class FRMFinestra
         Dim Immagine As New PictureBox
         Immagine.Height = 10
         Immagine.Width = 10
-        Immagine.Name = ("Mosca" & cNPunti)
-        Dim PosizioneMosca As New Point(cXmosca, cYmosca)
-        Immagine.Location = PosizioneMosca
+        Immagine.Name = "Mosca" & cNPunti
+        Immagine.Location = New Point(cXmosca, cYmosca)
         Immagine.Image = cImmagineMosca
         Immagine.BringToFront()
         Controls.Add(Immagine)
